@@ -68,6 +68,9 @@ Partial Public Class frmMain
     Private Sub mnuMail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMail.Click
         System.Diagnostics.Process.Start("mailto:author@mail.example?subject=MoorhuhnNET")
     End Sub
+    Private Sub mnuReadme_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuReadme.Click
+        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "readme.txt"))
+    End Sub
     Private Sub mnuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAbout.Click
         frmAbout.ShowDialog()
     End Sub
