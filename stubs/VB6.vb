@@ -4,26 +4,28 @@ Namespace Global.Microsoft.VisualBasic.Compatibility.VB6
 
     Public Module Twips
 
-        Private Function TwipsPerPixel(ByVal horizontal As Boolean) As Double
+        Private ReadOnly Dpi As System.Drawing.SizeF = ScreenDpi()
+
+        Private Function ScreenDpi() As System.Drawing.SizeF
             Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromHwnd(IntPtr.Zero)
-                Return 1440 / If(horizontal, g.DpiX, g.DpiY)
+                Return New System.Drawing.SizeF(g.DpiX, g.DpiY)
             End Using
         End Function
 
         Public Function PixelsToTwipsX(ByVal X As Double) As Double
-            Return X * TwipsPerPixel(True)
+            Return X * 1440 / Dpi.Width
         End Function
 
         Public Function PixelsToTwipsY(ByVal Y As Double) As Double
-            Return Y * TwipsPerPixel(False)
+            Return Y * 1440 / Dpi.Height
         End Function
 
         Public Function TwipsToPixelsX(ByVal X As Double) As Double
-            Return X / TwipsPerPixel(True)
+            Return X * Dpi.Width / 1440
         End Function
 
         Public Function TwipsToPixelsY(ByVal Y As Double) As Double
-            Return Y / TwipsPerPixel(False)
+            Return Y * Dpi.Height / 1440
         End Function
     End Module
 End Namespace
