@@ -5,7 +5,9 @@ Public Class frmAbout
     Private Sub tmrAnim_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrAnim.Tick
         ' Shows the main window's current frame on each tick, so the preview follows it without
         ' keeping its own counter.
+        Dim oldImage As Image = picAnim.BackgroundImage
         picAnim.BackgroundImage = frmMain.imgToLeft.Images(frmMain.frame)
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     Private Sub cmdMail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMail.Click

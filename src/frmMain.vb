@@ -123,11 +123,13 @@ Partial Public Class frmMain
 
     Private Sub tmrAnim_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrAnim.Tick
         Application.DoEvents()
+        Dim oldImage As Image = Me.BackgroundImage
         If moveleft Then
             Me.BackgroundImage = imgToLeft.Images.Item(frame)
         Else
             Me.BackgroundImage = imgToRight.Images.Item(frame)
         End If
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         frame += 1
         ' Frames run from 0 to 19, one for each of the 20 images in the list.
         If frame >= 20 Then frame = 0
