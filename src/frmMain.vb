@@ -6,9 +6,8 @@ Partial Public Class frmMain
     Dim moveleft As Boolean = True
 
     Private Sub frmMoorhuhn_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
-        ' MouseButtons.Left is &H100000, so this division gives 1 only when the left button alone
-        ' is held.
-        Dim Button As Short = eventArgs.Button \ &H100000
+        ' Dividing by MouseButtons.Left gives 1 only when the left button alone is held.
+        Dim Button As Short = eventArgs.Button \ MouseButtons.Left
         Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
         Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         If Button = 1 Then
@@ -23,7 +22,7 @@ Partial Public Class frmMain
         If frmControlPanel.Visible = False Then tmrMover.Start()
     End Sub
     Private Sub frmMoorhuhn_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
+        Dim Button As Short = eventArgs.Button \ MouseButtons.Left
         Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
         Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         If Button = 1 Then
