@@ -46,9 +46,9 @@ Partial Public Class frmMain
         Next
         ' This reverses the copies so the right-hand set faces the other way; the flipped image is
         ' stored back.
-        For i = 0 To imgToRight.Images.Count - 1
+        For I = 0 To imgToRight.Images.Count - 1
             Dim TMP As Image
-            TMP = imgToRight.Images.Item(i)
+            TMP = imgToRight.Images.Item(I)
             TMP.RotateFlip(RotateFlipType.RotateNoneFlipX)
             imgToRight.Images.Item(I) = TMP
         Next
